@@ -125,3 +125,60 @@ Public Class template_alias
         value = pvalue
     End Sub
 End Class
+
+
+Public Module misc
+
+    ''' <summary>The program's one protection instance.</summary>
+    Public licence As New protection
+
+    Private m_random As New Random
+
+    ''' <summary>RFC 822 date text, e.g. "Tue, 15 Dec 2026 22:15:31 GMT".</summary>
+    Public Function DHToRFC822(ByVal d As Date) As String
+        Return d.ToString("ddd, dd MMM yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) + " GMT"
+    End Function
+
+    ''' <summary>A new EAN-13 code: 12 random digits and their check digit.</summary>
+    Public Function GenBarCode() As String
+        Dim code As String = ""
+        Dim sum As Integer = 0
+        For i As Integer = 0 To 11
+            Dim digit As Integer = m_random.Next(10)
+            code += CStr(digit)
+            sum += digit * IIf(i Mod 2 = 0, 1, 3)
+        Next
+        Return code + CStr((10 - sum Mod 10) Mod 10)
+    End Function
+
+    ''' <summary>Two hex digits a byte; bad text throws.</summary>
+    Public Function HexToBuf(ByVal hex As String) As Byte()
+        If hex.Length Mod 2 <> 0 Then Throw New FormatException("odd number of hex digits")
+        Dim buf(hex.Length \ 2 - 1) As Byte
+        For i As Integer = 0 To buf.Length - 1
+            buf(i) = Byte.Parse(hex.Substring(i * 2, 2), Globalization.NumberStyles.AllowHexSpecifier)
+        Next
+        Return buf
+    End Function
+
+    ''' <summary>An OpenFileDialog filter for the picture files that can be read.</summary>
+    Public Function build_photo_files_filter() As String
+        Dim exts As New List(Of String)
+        For Each codec As Imaging.ImageCodecInfo In Imaging.ImageCodecInfo.GetImageDecoders()
+            exts.Add(codec.FilenameExtension.ToLower + ";" + codec.FilenameExtension)
+        Next
+        Return "Pictures|" + String.Join(";", exts.ToArray) + "|All files|*.*"
+    End Function
+
+    ''' <summary>True when the file loads as an image.</summary>
+    Public Function IsReadablePicture(ByVal path As String) As Boolean
+        Try
+            Using img As Image = Image.FromFile(path)
+                Return True
+            End Using
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
+
+End Module

@@ -51,6 +51,7 @@ Public Class project_settings
         Me.txtPaypalaccount.Text = m_project.paypal_account
         Me.slProtection.Value = m_project.protection_factor
         Me.txtBio.Text = m_project.bio_text
+        Me.picIndexImg.ImageLocation = m_project.biopageimage
         Me.txtBioLink.Text = m_project.bio_caption
         Me.chkGenerator.Checked = m_project.show_poweredby
         Me.txtFlash.Text = m_project.flashobject_path
@@ -78,8 +79,7 @@ Public Class project_settings
         m_project.paypal_account = Me.txtPaypalaccount.Text
         m_project.protection_factor = Me.slProtection.Value
         m_project.bio_text = Me.txtBio.Text
-        ' ImageLocation holds a path only after a picture is picked or a tab switch has loaded the
-        ' stored one.
+        ' ImageLocation holds the stored path from New on, or the picture picked since.
         m_project.biopageimage = Me.picIndexImg.ImageLocation
         m_project.bio_caption = Me.txtBioLink.Text
         m_project.captions_alignment = Me.cmbAlignment.Text

@@ -27,9 +27,10 @@ Public Class uc_album
         Dim a As album_item = m_album.getindexphoto
         If Not a Is Nothing Then
             Dim bmp As New Bitmap(a.filename)
-            ' Always 120x120 whatever the photo's shape; AlbumIndex uses Zoom to fit it into
+            ' At most 120x120, keeping the photo's proportions; AlbumIndex uses Zoom to fit it into
             ' 117x96.
-            AlbumIndex.Image = bmp.GetThumbnailImage(120, 120, mycallback(), IntPtr.Zero)
+            Dim scale As Double = 120 / Math.Max(bmp.Width, bmp.Height)
+            AlbumIndex.Image = bmp.GetThumbnailImage(CInt(bmp.Width * scale), CInt(bmp.Height * scale), mycallback(), IntPtr.Zero)
             AlbumIndex.Visible = True
             albumpic.Visible = False
         Else

@@ -91,7 +91,8 @@ Public Class uc_photo
 
     Private Sub cmbOrient_SelectedValueChanged(ByVal sender As System.Object, ByVal e As EventArgs) Handles cmbOrient.SelectedValueChanged
         If cmbOrient.SelectedItem IsNot Nothing AndAlso Me.picPreview.Image IsNot Nothing Then
-            ' RotateFlip changes the shown bitmap in place rather than redrawing from the file.
+            ' RotateFlip turns a copy of the photo as loaded, so each pick starts from the photo itself.
+            Me.picPreview.Image = CType(b.Clone(), Image)
             Call Me.picPreview.Image.RotateFlip(CType(cmbOrient.SelectedItem, IREnum).value)
             Call Me.picPreview.Refresh()
         End If
@@ -105,9 +106,9 @@ Public Class uc_photo
         My.Application.ApplicationContext.MainForm.Enabled = False
         Dim v_sellphoto As New sellphoto(m_photo)
         ' This centres the dialog across the main form. For example, Left 100, Width 800 and a
-        ' dialog Width 300 give x = 100 + 400 - 150 = 350. The top is set to the form's vertical
-        ' middle.
-        Call v_sellphoto.SetDesktopLocation(CInt(My.Application.ApplicationContext.MainForm.Left + My.Application.ApplicationContext.MainForm.Width / 2 - v_sellphoto.Width / 2), CInt(My.Application.ApplicationContext.MainForm.Top + My.Application.ApplicationContext.MainForm.Height / 2))
+        ' dialog Width 300 give x = 100 + 400 - 150 = 350. The top is the form's vertical middle less
+        ' half the dialog's height.
+        Call v_sellphoto.SetDesktopLocation(CInt(My.Application.ApplicationContext.MainForm.Left + My.Application.ApplicationContext.MainForm.Width / 2 - v_sellphoto.Width / 2), CInt(My.Application.ApplicationContext.MainForm.Top + My.Application.ApplicationContext.MainForm.Height / 2 - v_sellphoto.Height / 2))
         Call v_sellphoto.Show(Me)
         Call My.Application.DoEvents()
         Call v_sellphoto.Post()
