@@ -38,7 +38,8 @@ Public Class frmMain
     Friend Sub add_photos(ByVal node As TreeNode, ByVal files As String())
         For Each f As String In files
             If IsReadablePicture(f) Then
-                node.Nodes.Add(IO.Path.GetFileName(f)).Tag = CType(node.Tag, album).add_photo(m_project, f)
+                Dim p As album_item = CType(node.Tag, album).add_photo(m_project, f)
+                node.Nodes.Add(p.displayname).Tag = p
             End If
         Next
         node.Expand()

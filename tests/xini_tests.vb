@@ -28,7 +28,7 @@ Public Class xini_tests
                 names.Add(s.Name)
             Next
             Assert.Equal({"albums", "settings"}, names.ToArray)
-            Assert.StartsWith("<xini", xml.Substring(xml.IndexOf("<xini")))
+            Assert.Contains("<xini name=", xml)
             Assert.Equal(key = "", xml.Contains("Beach at noon"))
             Assert.Equal(key = "", xml.Contains("caption"))
         Next
