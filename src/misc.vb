@@ -146,7 +146,7 @@ Public Module misc
         For i As Integer = 0 To 11
             Dim digit As Integer = m_random.Next(10)
             code += CStr(digit)
-            sum += digit * IIf(i Mod 2 = 0, 1, 3)
+            sum += digit * If(i Mod 2 = 0, 1, 3)
         Next
         Return code + CStr((10 - sum Mod 10) Mod 10)
     End Function
