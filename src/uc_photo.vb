@@ -103,6 +103,8 @@ Public Class uc_photo
     End Sub
 
     Private Sub cmdSell_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSell.Click
+        ' The sale sends what the panel shows, so its edits go to the photo first.
+        Call save_data()
         My.Application.ApplicationContext.MainForm.Enabled = False
         Dim v_sellphoto As New sellphoto(m_photo)
         ' This centres the dialog across the main form. For example, Left 100, Width 800 and a
