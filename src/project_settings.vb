@@ -148,14 +148,6 @@ Public Class project_settings
         End If
     End Sub
 
-    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
-        ' Loads the stored bio image on any tab change, and only when a path is stored.
-        If m_project.biopageimage IsNot Nothing Then
-            Me.picIndexImg.ImageLocation = m_project.biopageimage
-        End If
-
-    End Sub
-
     Private Sub project_settings_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' When disabled, the checkbox is still loaded and saved; only its editing is blocked.
         Me.chkGenerator.Enabled = licence.is_registered()

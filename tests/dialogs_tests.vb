@@ -114,7 +114,7 @@ Public Class dialogs_tests
     End Sub
 
     <Fact>
-    Public Sub settings_dialog_ok_keeps_the_stored_bio_image()
+    Public Sub settings_dialog_ok_keeps_the_stored_or_picked_bio_image()
         Dim p As New tm_project(Path.Combine(temp_dir(), "p.xml"))
         Dim picture As String = make_png(10, 10)
         p.biopageimage = picture
@@ -127,5 +127,15 @@ Public Class dialogs_tests
         Dim q As New tm_project(p.filename)
         Assert.Equal({picture, "200", "50"}, {q.biopageimage, CStr(q.thumb_width), CStr(q.jpeg_quality)})
         Assert.Equal({"English", "French", "German"}, f.cmbLangue.Items.Cast(Of String).ToArray)
+
+        ' A picture picked in the dialog stays through tab changes until OK stores it.
+        Dim picked As String = make_png(12, 12)
+        Dim g As New project_settings(p)
+        g.Show()
+        g.picIndexImg.ImageLocation = picked
+        g.TabControl1.SelectedIndex = 2
+        g.TabControl1.SelectedIndex = 0
+        g.OK_Button.PerformClick()
+        Assert.Equal(picked, p.biopageimage)
     End Sub
 End Class
