@@ -78,6 +78,7 @@ Partial Class frmMain
         '
         'tvProject
         '
+        Me.tvProject.AllowDrop = True
         Me.tvProject.Dock = System.Windows.Forms.DockStyle.Fill
         Me.tvProject.HideSelection = False
         Me.tvProject.Name = "tvProject"

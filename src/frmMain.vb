@@ -95,6 +95,16 @@ Public Class frmMain
         End If
     End Sub
 
+    Private Sub tvProject_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles tvProject.DragEnter
+        ' Picture files dragged from a file manager are added to the album they are dropped on.
+        If e.Data.GetDataPresent(DataFormats.FileDrop) Then e.Effect = DragDropEffects.Copy
+    End Sub
+
+    Private Sub tvProject_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles tvProject.DragDrop
+        Dim node As TreeNode = tvProject.GetNodeAt(tvProject.PointToClient(New Point(e.X, e.Y)))
+        If node IsNot Nothing AndAlso TypeOf node.Tag Is album Then add_photos(node, CType(e.Data.GetData(DataFormats.FileDrop), String()))
+    End Sub
+
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         close_panel()
         m_project.save()

@@ -35,7 +35,7 @@ Module fixtures
     End Sub
 
     ''' <summary>Calls a form's private event handler, as the event would.</summary>
-    Sub raise(ByVal target As Object, ByVal handler As String)
-        target.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {target, EventArgs.Empty})
+    Sub raise(ByVal target As Object, ByVal handler As String, Optional ByVal e As EventArgs = Nothing)
+        target.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {target, If(e, EventArgs.Empty)})
     End Sub
 End Module

@@ -34,4 +34,27 @@ Public Class main_window_tests
         Assert.Equal({"Beach", "noon"}, {photo.caption, photo.comment})
         g.Dispose()
     End Sub
+
+    <Fact>
+    Public Sub files_dropped_on_an_album_node_become_its_photos()
+        Dim f As New frmMain(IO.Path.Combine(temp_dir(), "site.xml"))
+        f.Show()
+        f.mnuAddAlbum.PerformClick()
+        Dim text As String = IO.Path.Combine(temp_dir(), "notes.txt")
+        File.WriteAllText(text, "not a picture")
+        Dim files As New DataObject(DataFormats.FileDrop, New String() {make_png(20, 10), text})
+        Dim album_node As TreeNode = f.tvProject.Nodes(0).Nodes(0)
+        Dim drop = Sub(node As TreeNode)
+                       Dim at As Point = f.tvProject.PointToScreen(node.Bounds.Location + New Size(2, 2))
+                       raise(f, "tvProject_DragDrop", New DragEventArgs(files, 0, at.X, at.Y, DragDropEffects.Copy, DragDropEffects.Copy))
+                   End Sub
+        drop(album_node)
+        Assert.Equal(1, album_node.Nodes.Count)
+        ' Drops on the project node and on a photo node add nothing.
+        drop(f.tvProject.Nodes(0))
+        drop(album_node.Nodes(0))
+        Assert.Equal(1, album_node.Nodes.Count)
+        Assert.Equal(1, CType(album_node.Tag, album).photos.Count)
+        f.Dispose()
+    End Sub
 End Class
