@@ -114,7 +114,7 @@ Public Class dialogs_tests
     End Sub
 
     <Fact>
-    Public Sub settings_dialog_ok_keeps_the_stored_or_picked_bio_image()
+    Public Sub settings_dialog_keeps_the_stored_bio_image_until_ok_stores_a_picked_one()
         Dim p As New tm_project(Path.Combine(temp_dir(), "p.xml"))
         Dim picture As String = make_png(10, 10)
         p.biopageimage = picture
@@ -137,5 +137,12 @@ Public Class dialogs_tests
         g.TabControl1.SelectedIndex = 0
         g.OK_Button.PerformClick()
         Assert.Equal(picked, p.biopageimage)
+        ' Cancel leaves the stored picture, whatever was picked.
+        Dim h As New project_settings(p)
+        h.Show()
+        h.picIndexImg.ImageLocation = make_png(14, 14)
+        h.TabControl1.SelectedIndex = 2
+        h.Cancel_Button.PerformClick()
+        Assert.Equal(picked, New tm_project(p.filename).biopageimage)
     End Sub
 End Class
