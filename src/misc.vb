@@ -35,7 +35,7 @@ Public Class album_item
         Get
             IsPhoto = False
             If exists() Then
-                If caption.Length > 0 And comment.Length > 0 Then
+                If Len(caption) > 0 And Len(comment) > 0 Then
                     IsPhoto = True
                 End If
             End If

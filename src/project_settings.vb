@@ -100,11 +100,11 @@ Public Class project_settings
 
     ''' <summary>
     ''' Paints nested frames. Each Inflate shrinks the rectangle by that border size on every side,
-    ''' so a full repaint of the 146x72 box with borders 1, 1, 1 leaves a 140x66 centre in
-    ''' backcolor.
+    ''' so the 146x72 box with borders 1, 1, 1 leaves a 140x66 centre in backcolor, whatever part of
+    ''' the box is repainted.
     ''' </summary>
     Private Sub PictureBox1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox1.Paint
-        Dim r As New Drawing.Rectangle(e.ClipRectangle.Location, e.ClipRectangle.Size())
+        Dim r As Drawing.Rectangle = Me.PictureBox1.ClientRectangle
         e.Graphics.FillRectangle(New SolidBrush(m_project.get_mapped_color(0.6)), r)
         r.Inflate(-Me.border0.Value, -Me.border0.Value)
         e.Graphics.FillRectangle(New SolidBrush(m_project.innerframe_color), r)

@@ -31,6 +31,7 @@ Public Class uc_album
             ' 117x96.
             Dim scale As Double = 120 / Math.Max(bmp.Width, bmp.Height)
             AlbumIndex.Image = bmp.GetThumbnailImage(CInt(bmp.Width * scale), CInt(bmp.Height * scale), mycallback(), IntPtr.Zero)
+            bmp.Dispose()
             AlbumIndex.Visible = True
             albumpic.Visible = False
         Else

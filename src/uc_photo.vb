@@ -36,6 +36,7 @@ Public Class uc_photo
     Private Sub picPreview_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picPreview.Click
         Dim v_picpreview As New picpreview(Me.picPreview.Image)
         Call v_picpreview.ShowDialog()
+        v_picpreview.Dispose()
         v_picpreview = Nothing
     End Sub
 
@@ -51,7 +52,9 @@ Public Class uc_photo
         txtBarCode.Text = m_photo.barcode
         chkMakeAsDefault.Checked = m_photo.is_default
         lblCurrency.Text = m_photo.project.currency
-        ' A Bitmap created from a file keeps that file open for as long as the bitmap lives.
+        ' A Bitmap created from a file keeps that file open for as long as the bitmap lives, so the
+        ' one of an earlier load is disposed first.
+        If b IsNot Nothing Then b.Dispose()
         b = New Bitmap(m_photo.filename)
         Me.picPreview.Image = b
         ' Each orientation appears twice in the list, so FindString always selects the first copy.
@@ -78,21 +81,28 @@ Public Class uc_photo
         m_photo.caption = txtPhotoName.Text
         ' This needs a selected IREnum item; if nothing is selected, the cast yields Nothing.
         m_photo.orient = CType(cmbOrient.SelectedItem, IREnum).value
-        m_photo.price = txtPrice.Text
+        ' An emptied price box reads as 0.
+        m_photo.price = Val(txtPrice.Text)
         m_photo.barcode = txtBarCode.Text
         m_photo.is_default = chkMakeAsDefault.Checked
     End Sub
 
     Public Overrides Sub clean_up()
         MyBase.clean_up()
+        ' The preview shows a turned copy of b, or b itself; both are disposed.
+        If Me.picPreview.Image IsNot b Then Me.picPreview.Image.Dispose()
         Me.picPreview.Image = Nothing
+        If b IsNot Nothing Then b.Dispose()
         b = Nothing
     End Sub
 
     Private Sub cmbOrient_SelectedValueChanged(ByVal sender As System.Object, ByVal e As EventArgs) Handles cmbOrient.SelectedValueChanged
         If cmbOrient.SelectedItem IsNot Nothing AndAlso Me.picPreview.Image IsNot Nothing Then
-            ' RotateFlip turns a copy of the photo as loaded, so each pick starts from the photo itself.
+            ' RotateFlip turns a copy of the photo as loaded, so each pick starts from the photo itself;
+            ' the copy shown before is disposed.
+            Dim shown As Image = Me.picPreview.Image
             Me.picPreview.Image = CType(b.Clone(), Image)
+            If shown IsNot b Then shown.Dispose()
             Call Me.picPreview.Image.RotateFlip(CType(cmbOrient.SelectedItem, IREnum).value)
             Call Me.picPreview.Refresh()
         End If
@@ -119,7 +129,7 @@ Public Class uc_photo
         Do While v_sellphoto.busy
             My.Application.DoEvents()
         Loop
-        Call v_sellphoto.Hide()
+        Call v_sellphoto.Close()
         My.Application.ApplicationContext.MainForm.Enabled = True
         v_sellphoto = Nothing
     End Sub
@@ -132,6 +142,7 @@ Public Class uc_photo
         gc = e.Graphics
         ' The translucent band is drawn even when there is no image.
         gc.FillRectangle(sb, rect)
+        sb.Dispose()
         If picPreview.Image IsNot Nothing Then
             e.Graphics.DrawString(picPreview.Image.Width & " / " & picPreview.Image.Height, Me.Font, System.Drawing.Brushes.Black, 10, 15)
         End If

@@ -109,7 +109,12 @@ Public Class dialogs_tests
         Assert.Equal(30, photo.price)
         Assert.True(photo.is_default)
         Assert.Equal(RotateFlipType.Rotate180FlipNone, photo.orient)
+        panel.txtPrice.Text = ""
+        panel.save_data()
+        Assert.Equal(0, photo.price)
+        ' clean_up disposes the picture that the preview showed.
         panel.clean_up()
+        Assert.Throws(Of ArgumentException)(Function() shown.Width)
         host.Close()
     End Sub
 

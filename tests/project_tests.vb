@@ -51,6 +51,7 @@ Public Class project_tests
         Assert.Equal(RotateFlipType.Rotate90FlipX, qp.orient)
         Assert.Same(q, qp.project)
         Assert.Null(q.albums(1).getindexphoto)
+        Assert.False(New album_item With {.filename = qp.filename}.IsPhoto)
         Dim rss As RSSItem = q.getRSSItems("g1")
         Assert.Equal({"New album", "http://example.com/", "d"}, {rss.Title, rss.url, rss.description})
     End Sub
