@@ -45,7 +45,7 @@ Public Class album_item
     Public Sub New()
     End Sub
 
-    Public Overloads Property barcode() As String
+    Public Property barcode() As String
         Get
             If m_barcode Is Nothing Then
                 m_barcode = GenBarCode()

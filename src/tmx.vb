@@ -4,9 +4,7 @@ Public Class tmx
 
     Public Sub New()
         m_xini = New Xini.XiniFile
-        Dim encoding As System.Text.Encoding = System.Text.Encoding.UTF8
-        Dim encstring As Byte() = My.Resources.tmx
-        m_xini = m_xini.LoadContent(encoding.GetString(encstring))
+        m_xini = m_xini.LoadContent(System.Text.Encoding.UTF8.GetString(My.Resources.tmx))
         m_current_language = "English"
     End Sub
 

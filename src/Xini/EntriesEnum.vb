@@ -15,7 +15,7 @@ Public Class EntriesEnum
       ' Move along to the next item in the collection
       position += 1
 
-      If position < CType(Me._section.Count, Integer) Then
+      If position < Me._section.Count Then
          Return True
       Else
          Return False

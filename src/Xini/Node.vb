@@ -37,7 +37,7 @@ Public MustInherit Class Node
       End Get
       Set(ByVal value As String)
          Me.m_name = value
-         Me.Root.FireNodeChanged(Me, CType(IIf(TypeOf Me Is Section, NodeChange.SectionRenamed, NodeChange.EntryRenamed), NodeChange))
+         Me.Root.FireNodeChanged(Me, If(TypeOf Me Is Section, NodeChange.SectionRenamed, NodeChange.EntryRenamed))
       End Set
    End Property
 End Class
