@@ -22,12 +22,12 @@ Public Class frmRSS
 
     Private Sub FillList()
         Dim lsi As ListViewItem
-            Dim str As RSSItem
+            Dim item As RSSItem
             lstRSS.Items.Clear()
-            For Each str In m_items
+            For Each item In m_items
                 ' "feed" is the image key set in ImageList1.
-                lsi = New ListViewItem(str.Title, "feed")
-                lsi.Tag = str
+                lsi = New ListViewItem(item.Title, "feed")
+                lsi.Tag = item
                 lstRSS.Items.Add(lsi)
             Next
             ' The list is rebuilt with nothing selected, so Remove stays disabled until the user

@@ -4,7 +4,7 @@ Public Class uc_photo
     Inherits ipanel
 
     Dim m_photo As album_item
-    Private b As Bitmap
+    Private m_bitmap As Bitmap
 
     Sub New(ByVal p_photo As album_item)
         m_photo = p_photo
@@ -54,9 +54,9 @@ Public Class uc_photo
         lblCurrency.Text = m_photo.project.currency
         ' A Bitmap created from a file keeps that file open for as long as the bitmap lives, so the
         ' one of an earlier load is disposed first.
-        If b IsNot Nothing Then b.Dispose()
-        b = New Bitmap(m_photo.filename)
-        Me.picPreview.Image = b
+        If m_bitmap IsNot Nothing Then m_bitmap.Dispose()
+        m_bitmap = New Bitmap(m_photo.filename)
+        Me.picPreview.Image = m_bitmap
         ' Each orientation appears twice in the list, so FindString always selects the first copy.
         ' Setting the index raises SelectedValueChanged, which rotates the preview, so the bitmap
         ' must be assigned before this line.
@@ -89,11 +89,11 @@ Public Class uc_photo
 
     Public Overrides Sub clean_up()
         MyBase.clean_up()
-        ' The preview shows a turned copy of b, or b itself; both are disposed.
-        If Me.picPreview.Image IsNot b Then Me.picPreview.Image.Dispose()
+        ' The preview shows a turned copy of m_bitmap, or m_bitmap itself; both are disposed.
+        If Me.picPreview.Image IsNot m_bitmap Then Me.picPreview.Image.Dispose()
         Me.picPreview.Image = Nothing
-        If b IsNot Nothing Then b.Dispose()
-        b = Nothing
+        If m_bitmap IsNot Nothing Then m_bitmap.Dispose()
+        m_bitmap = Nothing
     End Sub
 
     Private Sub cmbOrient_SelectedValueChanged(ByVal sender As System.Object, ByVal e As EventArgs) Handles cmbOrient.SelectedValueChanged
@@ -101,8 +101,8 @@ Public Class uc_photo
             ' RotateFlip turns a copy of the photo as loaded, so each pick starts from the photo itself;
             ' the copy shown before is disposed.
             Dim shown As Image = Me.picPreview.Image
-            Me.picPreview.Image = CType(b.Clone(), Image)
-            If shown IsNot b Then shown.Dispose()
+            Me.picPreview.Image = CType(m_bitmap.Clone(), Image)
+            If shown IsNot m_bitmap Then shown.Dispose()
             Call Me.picPreview.Image.RotateFlip(CType(cmbOrient.SelectedItem, IREnum).value)
             Call Me.picPreview.Refresh()
         End If
